@@ -1,0 +1,25 @@
+Namespace My.Resources
+
+  'The project's resources, read from Resources.resx.
+  <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+   Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+  Friend Module Resources
+
+    Private resourceMan As Global.System.Resources.ResourceManager
+
+    Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+      Get
+        If Object.ReferenceEquals(resourceMan, Nothing) Then
+          resourceMan = New Global.System.Resources.ResourceManager("ComPort_Template1.Resources", GetType(Resources).Assembly)
+        End If
+        Return resourceMan
+      End Get
+    End Property
+
+    Friend ReadOnly Property IG() As System.Drawing.Bitmap
+      Get
+        Return CType(ResourceManager.GetObject("IG"), System.Drawing.Bitmap)
+      End Get
+    End Property
+  End Module
+End Namespace
