@@ -20,6 +20,7 @@ Public Class Form1Tests
   End Sub
 
   Sub Dispose() Implements IDisposable.Dispose
+    _port.Close()
     form.Dispose()
   End Sub
 
@@ -40,6 +41,11 @@ Public Class Form1Tests
   Function Download() As String
     form.DownloadToolStripMenuItem.PerformClick()
     Return form.TextBox1.Text
+  End Function
+
+  Function Comms() As Form2
+    form.CommsToolStripMenuItem.PerformClick()
+    Return Application.OpenForms.OfType(Of Form2)().Single()
   End Function
 
   <Fact> Sub StartHasThe32CellsInOrderAllSpaces()
@@ -81,8 +87,7 @@ Public Class Form1Tests
   End Sub
 
   <Fact> Sub CommsGivesAMessageWhenThePortCannotOpenAndGoesOn()
-    form.CommsToolStripMenuItem.PerformClick()
-    Dim comms = Application.OpenForms.OfType(Of Form2)().Single()
+    Dim comms = Me.Comms()
     Dim message As Form = Nothing
     Dim closer As New Timer With {.Interval = 100, .Enabled = True}
     AddHandler closer.Tick, Sub()
@@ -93,6 +98,31 @@ Public Class Form1Tests
     comms.Button1.PerformClick()
     closer.Dispose()
     Assert.NotNull(message)
+    Assert.False(_port.IsOpen)
+    Assert.Equal("Open", comms.Button1.Text)
+    comms.Close()
+  End Sub
+
+  ' Runs under stubs/display.sh, the stand-in for the display at the far end of the line.
+  <Fact> Sub DownloadSendsTheDisplayWhatTheTextBoxShowsOnePerCtsPulse()
+    Dim received = Environment.GetEnvironmentVariable("DISPLAY_STUB_LOG")
+    Assert.True(received IsNot Nothing, "run under stubs/display.sh")
+    Dim comms = Me.Comms()
+    comms.ComboBox1.Text = Environment.GetEnvironmentVariable("DISPLAY_STUB_PORT")
+    comms.Button1.PerformClick()
+    Assert.True(_port.IsOpen)
+    form.Press(Keys.H)
+    ClickCell(1)
+    form.Press(Keys.Space)
+    form.Press(Keys.I)
+    Dim sent = Download()
+    Dim deadline = Now.AddSeconds(5)
+    Do While IO.File.ReadAllText(received).Length < 64 AndAlso Now < deadline
+      Threading.Thread.Sleep(50)
+    Loop
+    Assert.Equal("H1 0I7 0", sent.Substring(0, 8))
+    Assert.Equal(sent, IO.File.ReadAllText(received))
+    comms.Button1.PerformClick()
     Assert.False(_port.IsOpen)
     Assert.Equal("Open", comms.Button1.Text)
     comms.Close()
