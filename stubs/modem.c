@@ -12,12 +12,15 @@
 
 static int pulse;                               /* a byte went out: CTS reads low once */
 
+static dev_t port;                              /* the pty's device, looked up once */
+
 static int is_port(int fd)
 {
-  struct stat port, st;
+  struct stat st;
   const char *name = getenv("DISPLAY_STUB_PORT");
-  return name && stat(name, &port) == 0 && fstat(fd, &st) == 0 && S_ISCHR(st.st_mode)
-         && st.st_rdev == port.st_rdev;
+  if (!port && (!name || stat(name, &st) != 0)) return 0;
+  if (!port) port = st.st_rdev;
+  return fstat(fd, &st) == 0 && S_ISCHR(st.st_mode) && st.st_rdev == port;
 }
 
 int ioctl(int fd, unsigned long request, ...)
