@@ -9,6 +9,7 @@ Public Class Form1
   End Sub
 
   Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    If e.KeyCode = Keys.ShiftKey Or e.KeyCode = Keys.ControlKey Or e.KeyCode = Keys.Menu Then Exit Sub 'A modifier alone types nothing
     Box_Alias = Box_collection(Curs)
     ' KeyValue is the key code, so the A key stores "65", Shift or not.
     Box_Alias.Tbox_char = e.KeyValue.ToString
@@ -78,20 +79,22 @@ Public Class Form1
 
     If _port.IsOpen Then
       i = 1
+      Dim give_up As Date = Now.AddSeconds(2)           'The display has 2 s for each handshake pulse
       Do
         If _port.CtsHolding Then
           ' The StringBuilder indexes from 0 while i counts 1 to 64.
           _port.Write(send_string(i - 1))
-          ' Spin until CTS drops, so each byte takes one full handshake pulse; there is no
-          ' timeout.
+          give_up = Now.AddSeconds(2)
+          ' Spin until CTS drops, so each byte takes one full handshake pulse, or until give_up.
           Do
-          Loop Until _port.CtsHolding = False
+          Loop Until _port.CtsHolding = False Or Now > give_up
           i = i + 1
           ' Sending stops after 64 characters, which is two per cell: the cell's character and a
           ' one-character colour.
           If i > 64 Then Exit Do
         End If
-      Loop
+      Loop Until Now > give_up
+      If i <= 64 Then MsgBox("The display did not answer: " & (i - 1) & " of 64 characters sent.", MsgBoxStyle.Exclamation, "Download")
 
     End If
     TextBox1.Text = send_string.ToString

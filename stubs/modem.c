@@ -1,7 +1,8 @@
 /* Stand-in for the display's handshake lines, preloaded (LD_PRELOAD) by display.sh.
    A pseudo-terminal has no modem lines, so Mono's SerialPort cannot open it or read CTS.
    For the pty at $DISPLAY_STUB_PORT only: setting DTR and RTS succeeds, and CTS, the display's
-   ready line, reads high while it waits for a byte and low once after each byte written to it. */
+   ready line, reads high while it waits for a byte and low once after each byte written to it.
+   While the file $DISPLAY_STUB_OFF exists the display is off: CTS stays low. */
 #define _GNU_SOURCE
 #include <dlfcn.h>
 #include <stdarg.h>
@@ -34,7 +35,8 @@ int ioctl(int fd, unsigned long request, ...)
   if ((request == TIOCMGET || request == TIOCMSET || request == TIOCMBIS || request == TIOCMBIC)
       && is_port(fd)) {
     if (request == TIOCMGET) {
-      *(int *)arg = TIOCM_DSR | TIOCM_CD | (pulse ? 0 : TIOCM_CTS);
+      const char *off = getenv("DISPLAY_STUB_OFF");
+      *(int *)arg = TIOCM_DSR | TIOCM_CD | (pulse || (off && access(off, F_OK) == 0) ? 0 : TIOCM_CTS);
       pulse = 0;
     }
     return 0;

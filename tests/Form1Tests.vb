@@ -48,6 +48,29 @@ Public Class Form1Tests
     Return Application.OpenForms.OfType(Of Form2)().Single()
   End Function
 
+  ' Comms with the port of stubs/display.sh, the stand-in for the display at the far end of the line, open.
+  Function CommsOnTheDisplayStandIn() As Form2
+    Assert.True(Environment.GetEnvironmentVariable("DISPLAY_STUB_PORT") IsNot Nothing, "run under stubs/display.sh")
+    Dim comms = Me.Comms()
+    comms.ComboBox1.Text = Environment.GetEnvironmentVariable("DISPLAY_STUB_PORT")
+    comms.Button1.PerformClick()
+    Assert.True(_port.IsOpen)
+    Return comms
+  End Function
+
+  ' The message box that action shows, closed, or Nothing.
+  Function MessageOf(ByVal action As Action) As Form
+    Dim message As Form = Nothing
+    Dim closer As New Timer With {.Interval = 100, .Enabled = True}
+    AddHandler closer.Tick, Sub()
+                              If message Is Nothing Then message = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                              If message IsNot Nothing Then message.Close()
+                            End Sub
+    action()
+    closer.Dispose()
+    Return message
+  End Function
+
   <Fact> Sub StartHasThe32CellsInOrderAllSpaces()
     Assert.Equal(32, Box_collection.Count)
     For i = 1 To 32
@@ -88,29 +111,16 @@ Public Class Form1Tests
 
   <Fact> Sub CommsGivesAMessageWhenThePortCannotOpenAndGoesOn()
     Dim comms = Me.Comms()
-    Dim message As Form = Nothing
-    Dim closer As New Timer With {.Interval = 100, .Enabled = True}
-    AddHandler closer.Tick, Sub()
-                              message = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                              If message IsNot Nothing Then message.Close()
-                            End Sub
     comms.ComboBox1.Text = "/dev/no-such-port"
-    comms.Button1.PerformClick()
-    closer.Dispose()
-    Assert.NotNull(message)
+    Assert.NotNull(MessageOf(Sub() comms.Button1.PerformClick()))
     Assert.False(_port.IsOpen)
     Assert.Equal("Open", comms.Button1.Text)
     comms.Close()
   End Sub
 
-  ' Runs under stubs/display.sh, the stand-in for the display at the far end of the line.
   <Fact> Sub DownloadSendsTheDisplayWhatTheTextBoxShowsOnePerCtsPulse()
+    Dim comms = CommsOnTheDisplayStandIn()
     Dim received = Environment.GetEnvironmentVariable("DISPLAY_STUB_LOG")
-    Assert.True(received IsNot Nothing, "run under stubs/display.sh")
-    Dim comms = Me.Comms()
-    comms.ComboBox1.Text = Environment.GetEnvironmentVariable("DISPLAY_STUB_PORT")
-    comms.Button1.PerformClick()
-    Assert.True(_port.IsOpen)
     form.Press(Keys.H)
     ClickCell(1)
     form.Press(Keys.Space)
@@ -126,5 +136,18 @@ Public Class Form1Tests
     Assert.False(_port.IsOpen)
     Assert.Equal("Open", comms.Button1.Text)
     comms.Close()
+  End Sub
+
+  <Fact> Sub DownloadGivesUpWithAMessageWhenTheDisplayNeverRaisesCts()
+    CommsOnTheDisplayStandIn().Close()
+    Dim off = Environment.GetEnvironmentVariable("DISPLAY_STUB_OFF")
+    IO.File.WriteAllText(off, "")
+    ' The display comes back on after 10 s, so that a Download that does not give up ends too.
+    Using back_on As New Threading.Timer(Sub(s) IO.File.Delete(off), Nothing, 10000, -1)
+      Dim started = Now
+      Assert.NotNull(MessageOf(Sub() Download()))
+      Assert.True(Now < started.AddSeconds(10))
+    End Using
+    IO.File.Delete(off)
   End Sub
 End Class
