@@ -13,11 +13,10 @@ Public Class Form1
     Box_Alias = Box_collection(Curs)
     ' KeyValue is the key code, so the A key stores "65", Shift or not.
     Box_Alias.Tbox_char = e.KeyValue.ToString
-    Curs = (Curs + 1)
+    Curs = Curs + 1
     If Curs > 32 Then                                  'Wrap around
       Curs = 1
     End If
-    Box_Alias = Box_collection(Curs)
     clr()
     Box_Alias = Box_collection(Curs)                   'Curs = Next square
     Box_Alias.BackColor = Color.Yellow                 'switch colour to yellow
