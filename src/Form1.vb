@@ -1,7 +1,6 @@
 Imports System.IO.Ports
 Public Class Form1
   Dim send_string As New System.Text.StringBuilder
-  Dim str_len As Short
 
   Private Sub CommsToolStripMenuItem_Click(ByVal sender As System.Object, _
                                            ByVal e As System.EventArgs) Handles CommsToolStripMenuItem.Click
